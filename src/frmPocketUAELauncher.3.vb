@@ -829,6 +829,7 @@ Partial Public Class frmPocketUAELauncher
         Me.Controls.Add(Me.pnlGreen)
         Me.Controls.Add(Me.pnlRed)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Menu = Me.mnuHelp
         Me.Text = "Pocket UAE Launcher"
 

@@ -54,6 +54,16 @@ Partial Public Class frmPocketUAELauncher
 		Application.Run(New frmPocketUAELauncher())
 	End Sub
 
+	'Routine name:          New
+	'Purpose of routine:    This routine builds the form's controls and sets AppPath to
+	'                       the program's folder, where the emulator, its settings files
+	'                       and its disk files are kept.  A caller may point AppPath
+	'                       elsewhere before the form is shown.
+	Public Sub New()
+		InitializeComponent()
+		AppPath = Application.StartupPath
+	End Sub
+
 
 	' Declares
 	Public AppPath As String
