@@ -397,9 +397,9 @@ Public Class Registry
             Dim bytes As Byte() = GetValue(rootKey, keyName, valueName)
 
             If Not (bytes Is Nothing) Then
-                ' The value's bytes are decoded as UTF-16, using the byte count the registry
-                ' reported.
-                value = System.Text.Encoding.Unicode.GetString(bytes, 0, bytes.Length)
+                ' The value's bytes are decoded as UTF-16, less the terminating null that the
+                ' registry stores with a string.
+                value = System.Text.Encoding.Unicode.GetString(bytes, 0, bytes.Length).TrimEnd(ChrW(0))
             End If
         Catch
 

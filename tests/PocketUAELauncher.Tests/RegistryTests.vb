@@ -7,7 +7,7 @@ Public Class RegistryTests
         Dim strRegistry As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Dim strKey As String = Path.Combine(strRegistry, "HKEY_LOCAL_MACHINE", "Software", "Test")
         Directory.CreateDirectory(strKey)
-        File.WriteAllBytes(Path.Combine(strKey, "Name"), Text.Encoding.Unicode.GetBytes("Amiga"))
+        File.WriteAllBytes(Path.Combine(strKey, "Name"), Text.Encoding.Unicode.GetBytes("Amiga" & ChrW(0)))
         File.WriteAllBytes(Path.Combine(strKey, "Count"), BitConverter.GetBytes(42))
         File.WriteAllBytes(Path.Combine(strKey, "Short"), New Byte() {1, 2})
         Environment.SetEnvironmentVariable("COREDLL_REGISTRY", strRegistry)
