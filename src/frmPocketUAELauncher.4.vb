@@ -32,8 +32,7 @@ Partial Public Class frmPocketUAELauncher
     '                       from the program's folder and puts each option list on its
     '                       first entry.  No settings file is loaded meanwhile.
     Private Sub frmPocketUAELauncher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        JustLoading = True
-        FillList(cboConfigs, "*.cfg")
+        RefreshConfigs()
         FillList(cboKickstartKEY, "*.key")
         For Each cboList As ComboBox In New ComboBox() {cboDF0, cboDF1, cboDF2, cboDF3}
             FillList(cboList, "*.adf")
@@ -43,7 +42,6 @@ Partial Public Class frmPocketUAELauncher
         For Each cboList As ComboBox In New ComboBox() {cboProcessor, cboChipset, cboKickstart, cboWidth, cboDriver, cboSoundOutput, cboFloppySpeed}
             cboList.SelectedIndex = 0
         Next
-        JustLoading = False
     End Sub
 
     'Routine name:          FillList
@@ -74,8 +72,8 @@ Partial Public Class frmPocketUAELauncher
     End Sub
 
     'Routine name:          RefreshConfigs
-    'Purpose of routine:    This routine lists the settings files again after one has
-    '                       been saved or deleted, without loading any of them.
+    'Purpose of routine:    This routine lists the settings files at start and after
+    '                       one has been saved or deleted, without loading any of them.
     Private Sub RefreshConfigs()
         JustLoading = True
         FillList(cboConfigs, "*.cfg")
