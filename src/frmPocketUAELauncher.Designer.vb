@@ -58,6 +58,6 @@ Partial Class frmPocketUAELauncher
     Friend WithEvents btnHelpJoystickFire As System.Windows.Forms.Button
     Friend WithEvents btnHelpRightMouseButton As System.Windows.Forms.Button
     Friend WithEvents btnHelpLeftMouseButton As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblBy2 As System.Windows.Forms.Label
     Friend WithEvents btnDetectScreenMode As System.Windows.Forms.Button
 End Class

@@ -39,7 +39,7 @@ Partial Public Class frmPocketUAELauncher
         Next
         FillList(cboHardFile, "*.hdf")
         FillList(cboHardDirectory, "")
-        For Each cboList As ComboBox In New ComboBox() {cboProcessor, cboChipset, cboKickstart, cboWidth, cboDriver, cboSoundOutput, cboFloppySpeed}
+        For Each cboList As ComboBox In New ComboBox() {cboProcessor, cboChipset, cboKickstart, cboScreenMode, cboDriver, cboSoundOutput, cboFloppySpeed}
             cboList.SelectedIndex = 0
         Next
     End Sub
@@ -122,7 +122,7 @@ Partial Public Class frmPocketUAELauncher
             "fast_copper", chkFastCopper, "chip_memory", trkChipMemory, "fast_memory", trkFastMemory, _
             "z3_memory", trkZ3Memory, "bogo_memory", trkBogoMemory, "df0", cboDF0, "df1", cboDF1, _
             "df2", cboDF2, "df3", cboDF3, "floppy_speed", cboFloppySpeed, "hard_file", cboHardFile, _
-            "hard_directory", cboHardDirectory, "debug_output", chkDebugOutput, "screen_mode", cboWidth, _
+            "hard_directory", cboHardDirectory, "debug_output", chkDebugOutput, "screen_mode", cboScreenMode, _
             "driver", cboDriver, "rotation", radRotateRight, "frame_skip", trkFrameSkip, _
             "full_screen", chkFullScreen, "fast_blitter", chkFastBlitter, "ntsc", chkNTSC, _
             "sound_output", cboSoundOutput, "stereo", radStereo, "sound_frequency", trkFrequency, _
@@ -268,9 +268,9 @@ Partial Public Class frmPocketUAELauncher
         Dim rctScreen As System.Drawing.Rectangle = Screen.PrimaryScreen.Bounds
 
         If Math.Max(rctScreen.Width, rctScreen.Height) >= 640 Then
-            cboWidth.SelectedIndex = 1
+            cboScreenMode.SelectedIndex = 1
         Else
-            cboWidth.SelectedIndex = 0
+            cboScreenMode.SelectedIndex = 0
         End If
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class frmPocketUAELauncher
         Me.btnQuit = New System.Windows.Forms.Button
         Me.tab1Files = New System.Windows.Forms.TabPage
         Me.lblBy = New System.Windows.Forms.Label
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblBy2 = New System.Windows.Forms.Label
         Me.lblURL = New System.Windows.Forms.Label
         Me.lblPocketUAEL = New System.Windows.Forms.Label
         Me.lblPocketUAEL2 = New System.Windows.Forms.Label
@@ -76,7 +76,7 @@ Partial Public Class frmPocketUAELauncher
         Me.lblFrameSkipping = New System.Windows.Forms.Label
         Me.chkFullScreen = New System.Windows.Forms.CheckBox
         Me.trkFrameSkip = New System.Windows.Forms.TrackBar
-        Me.cboWidth = New System.Windows.Forms.ComboBox
+        Me.cboScreenMode = New System.Windows.Forms.ComboBox
         Me.lblScreenMode = New System.Windows.Forms.Label
         Me.chkFastBlitter = New System.Windows.Forms.CheckBox
         Me.chkNTSC = New System.Windows.Forms.CheckBox
@@ -169,7 +169,7 @@ Partial Public Class frmPocketUAELauncher
         Me.btnQuit.Size = New System.Drawing.Size(80, 18)
         Me.btnQuit.Text = "Quit"
         Me.tab1Files.Controls.Add(Me.lblBy)
-        Me.tab1Files.Controls.Add(Me.Label1)
+        Me.tab1Files.Controls.Add(Me.lblBy2)
         Me.tab1Files.Controls.Add(Me.lblURL)
         Me.tab1Files.Controls.Add(Me.lblPocketUAEL)
         Me.tab1Files.Controls.Add(Me.lblPocketUAEL2)
@@ -184,11 +184,11 @@ Partial Public Class frmPocketUAELauncher
         Me.lblBy.Size = New System.Drawing.Size(144, 14)
         Me.lblBy.Text = "By: John Doe"
         Me.lblBy.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Label1.ForeColor = System.Drawing.Color.Black
-        Me.Label1.Location = New System.Drawing.Point(84, 58)
-        Me.Label1.Size = New System.Drawing.Size(144, 14)
-        Me.Label1.Text = "&& Jane Roe"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.lblBy2.ForeColor = System.Drawing.Color.Black
+        Me.lblBy2.Location = New System.Drawing.Point(84, 58)
+        Me.lblBy2.Size = New System.Drawing.Size(144, 14)
+        Me.lblBy2.Text = "&& Jane Roe"
+        Me.lblBy2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         Me.lblURL.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
         Me.lblURL.Location = New System.Drawing.Point(6, 200)
         Me.lblURL.Size = New System.Drawing.Size(222, 16)
@@ -446,7 +446,7 @@ Partial Public Class frmPocketUAELauncher
         Me.tab4Graphics.Controls.Add(Me.lblFrameSkipping)
         Me.tab4Graphics.Controls.Add(Me.chkFullScreen)
         Me.tab4Graphics.Controls.Add(Me.trkFrameSkip)
-        Me.tab4Graphics.Controls.Add(Me.cboWidth)
+        Me.tab4Graphics.Controls.Add(Me.cboScreenMode)
         Me.tab4Graphics.Controls.Add(Me.lblScreenMode)
         Me.tab4Graphics.Controls.Add(Me.chkFastBlitter)
         Me.tab4Graphics.Controls.Add(Me.chkNTSC)
@@ -499,10 +499,10 @@ Partial Public Class frmPocketUAELauncher
         Me.trkFrameSkip.Minimum = 1
         Me.trkFrameSkip.Size = New System.Drawing.Size(208, 48)
         Me.trkFrameSkip.Value = 1
-        Me.cboWidth.Items.Add("320x240 (Standard PocketPC)")
-        Me.cboWidth.Items.Add("640x480 (VGA PocketPC)")
-        Me.cboWidth.Location = New System.Drawing.Point(8, 24)
-        Me.cboWidth.Size = New System.Drawing.Size(208, 22)
+        Me.cboScreenMode.Items.Add("320x240 (Standard PocketPC)")
+        Me.cboScreenMode.Items.Add("640x480 (VGA PocketPC)")
+        Me.cboScreenMode.Location = New System.Drawing.Point(8, 24)
+        Me.cboScreenMode.Size = New System.Drawing.Size(208, 22)
         Me.lblScreenMode.Location = New System.Drawing.Point(8, 8)
         Me.lblScreenMode.Size = New System.Drawing.Size(96, 16)
         Me.lblScreenMode.Text = "Screen Mode:"

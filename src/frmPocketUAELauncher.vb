@@ -131,7 +131,7 @@ Partial Public Class frmPocketUAELauncher
 	Friend WithEvents btnDelete As System.Windows.Forms.Button
 	Friend WithEvents lblFileName As System.Windows.Forms.Label
 	Friend WithEvents txtFileName As System.Windows.Forms.TextBox
-	Friend WithEvents cboWidth As System.Windows.Forms.ComboBox
+	Friend WithEvents cboScreenMode As System.Windows.Forms.ComboBox
 	Friend WithEvents btnHelpSave As System.Windows.Forms.Button
 	Friend WithEvents btnHelpDriver As System.Windows.Forms.Button
 	Friend WithEvents cboDriver As System.Windows.Forms.ComboBox

@@ -165,7 +165,7 @@ Public Class LauncherTests
         Dim rctScreen As Drawing.Rectangle = Screen.PrimaryScreen.Bounds
         frmLauncher.tabUAE.SelectedTab = frmLauncher.tab4Graphics
         frmLauncher.btnDetectScreenMode.PerformClick()
-        Assert.Equal(If(Math.Max(rctScreen.Width, rctScreen.Height) >= 640, 1, 0), frmLauncher.cboWidth.SelectedIndex)
+        Assert.Equal(If(Math.Max(rctScreen.Width, rctScreen.Height) >= 640, 1, 0), frmLauncher.cboScreenMode.SelectedIndex)
     End Sub
 
     <Fact>
